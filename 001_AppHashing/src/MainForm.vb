@@ -38,7 +38,6 @@ Partial Class MainForm
 
     Private CheckExpandableCheckBox As Boolean = False
 
-    <NonSerialized()> _
     Friend Shared _resourceLookup As IndexToText
 
 #End Region
@@ -55,38 +54,38 @@ Partial Class MainForm
     End Sub
 
 #Region "Input Mode"
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
         ' The text is escaped so that spaces or symbols in TextBox6 stay inside the single query
         ' value.
         Process.Start(_resourceLookup(2468) & Uri.EscapeDataString(TextBox6.Text))
     End Sub
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles Button7.Click
         ' With allowxp True, Button9 pastes from the clipboard. With allowxp False, Button9 opens
         ' a file dialog instead.
         allowxp = True
         TextBox7.Text = _resourceLookup(387)
         TextBox7.ReadOnly = False
         TextBox7.AllowDrop = False
-        Button8.Image = UiResources.PasteHS
-        ToolTip1.SetToolTip(Button8, UiResources.PasteClipboard)
+        Button9.Image = UiResources.PasteHS
+        ToolTip1.SetToolTip(Button9, UiResources.PasteClipboard)
     End Sub
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' In file mode TextBox7 is read-only, so its text comes only from the dialog or a drop.
         allowxp = False
         TextBox7.Text = _resourceLookup(387)
         TextBox7.ReadOnly = True
         TextBox7.AllowDrop = True
-        Button8.Image = UiResources.folder16
-        ToolTip1.SetToolTip(Button8, UiResources.SelectFile)
+        Button9.Image = UiResources.folder16
+        ToolTip1.SetToolTip(Button9, UiResources.SelectFile)
     End Sub
 #End Region
 
 #Region "File Selector"
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         FormHelper.ToggleSize(Me)
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         If allowxp = True Then
             ' Clipboard.GetText returns an empty string when the clipboard holds no text.
             TextBox7.Text = Clipboard.GetText()
@@ -100,7 +99,7 @@ Partial Class MainForm
 #End Region
 
 #Region "Verify Box"
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         If RadioButton1.Checked = True Then
             ' This compare is case-sensitive, so a typed hash matches only when its letter case
             ' equals the shown result. Because Or is used, all six boxes are compared every time.
@@ -195,49 +194,49 @@ Partial Class MainForm
     ''' Button12 and Button13 restore ButtonUpdate, while Button10 and Button11 swap in
     ''' PictureBoxUpdate. Button1, Button15, Button16 and Button17 do the same for the About pair.
     ''' </summary>
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         PictureBoxUpdate.Visible = False
         ButtonUpdate.Visible = True
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         PictureBoxUpdate.Visible = False
         ButtonUpdate.Visible = True
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         PictureBoxUpdate.Visible = True
         ButtonUpdate.Visible = False
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         PictureBoxUpdate.Visible = True
         ButtonUpdate.Visible = False
     End Sub
 
-    Private Sub Button15_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button15_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button15.Click
         PictureBoxAbout.Visible = False
         ButtonAbout.Visible = True
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         PictureBoxAbout.Visible = False
         ButtonAbout.Visible = True
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button16_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button16.Click
         PictureBoxAbout.Visible = True
         ButtonAbout.Visible = False
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button17_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button17.Click
         PictureBoxAbout.Visible = True
         ButtonAbout.Visible = False
     End Sub
 #End Region
 
 #Region "About"
-    Private Sub ButtonAbout_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonAbout_Click(sender As Object, e As EventArgs) Handles ButtonAbout.Click
         Dim aboutstring As String
         aboutstring = UiResources.AboutInformation
 
@@ -251,7 +250,7 @@ Partial Class MainForm
 #End Region
 
 #Region "Update Checker"
-    Private Sub Button10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUpdate.Click
         Try
             Dim WebClientObject As New WebClient
             Dim WebContents As String

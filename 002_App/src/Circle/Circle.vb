@@ -2,14 +2,15 @@ Namespace Circle
 Public Class Circle
     Dim frame As Integer
     Dim total As Integer
-    Dim sz As Size
+    Dim sz As New Size(16, 16)
 
-    Private Sub Circle_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Circle_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         PictureBox1.BackgroundImage = App.Resources2.staticcircle
     End Sub
 
     Protected Overrides Sub OnResize(ByVal e As System.EventArgs)
         Size = sz
+        MyBase.OnResize(e)
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
