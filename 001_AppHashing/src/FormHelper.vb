@@ -8,12 +8,9 @@ Namespace Global.Utilities
         ''' first row of the verify box.
         ''' </summary>
         Public Sub ToggleSize(ByVal form As App.Hashing.MainForm)
-            Dim compact As Integer = form.GroupBox3.Top + form.Button8.Bottom + 6
-            If form.ClientSize.Height > compact Then
-                form.ClientSize = New Size(form.ClientSize.Width, compact)
-            Else
-                form.ClientSize = New Size(form.ClientSize.Width, form.GroupBox3.Bottom + 12)
-            End If
+            Dim hidden As Integer = form.GroupBox3.Height - form.Button8.Bottom - 6
+            If form.ClientSize.Height >= form.GroupBox3.Bottom Then hidden = -hidden
+            form.ClientSize = New Size(form.ClientSize.Width, form.ClientSize.Height + hidden)
         End Sub
 
         ''' <summary>

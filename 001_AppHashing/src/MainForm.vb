@@ -352,4 +352,100 @@ Partial Class MainForm
     End Sub
 #End Region
 
+#Region "Hash Workers"
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If OpenFileDialog1.ShowDialog = DialogResult.OK Then
+            _selectedFile = OpenFileDialog1.FileName
+            TextBox1.Text = _selectedFile
+            _md5Checked = CheckBox1.Checked
+            _sha1Checked = CheckBox2.Checked
+            _sha256Checked = CheckBox3.Checked
+            _sha384Checked = CheckBox4.Checked
+            _sha512Checked = CheckBox5.Checked
+            _crc32Checked = CheckBox6.Checked
+            StartHash(_md5Checked, BackgroundWorkerMD5, "MD5")
+            StartHash(_sha1Checked, BackgroundWorkerSHA1, "SHA1")
+            StartHash(_sha256Checked, BackgroundWorkerSHA256, "SHA256")
+            StartHash(_sha384Checked, BackgroundWorkerSHA384, "SHA384")
+            StartHash(_sha512Checked, BackgroundWorkerSHA512, "SHA512")
+            StartHash(_crc32Checked, BackgroundWorkerCRC32, "CRC32")
+        End If
+    End Sub
+
+    Private Sub StartHash(ByVal isChecked As Boolean, ByVal worker As BackgroundWorker, ByVal algorithm As String)
+        If isChecked AndAlso worker.IsBusy <> True Then
+            worker.RunWorkerAsync(algorithm)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Gives the progress bar and the text box of a hash worker's row.
+    ''' </summary>
+    Private Function HashRow(ByVal worker As Object) As Control()
+        If worker Is BackgroundWorkerMD5 Then Return {ProgressBar1, TextBox2}
+        If worker Is BackgroundWorkerSHA1 Then Return {ProgressBar2, TextBox3}
+        If worker Is BackgroundWorkerSHA256 Then Return {ProgressBar3, TextBox4}
+        If worker Is BackgroundWorkerSHA384 Then Return {ProgressBar4, TextBox5}
+        If worker Is BackgroundWorkerSHA512 Then Return {ProgressBar5, TextBox6}
+        Return {ProgressBar6, TextBox8}
+    End Function
+
+    Private Sub HashWorker_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles BackgroundWorkerMD5.DoWork, BackgroundWorkerSHA1.DoWork, BackgroundWorkerSHA256.DoWork, BackgroundWorkerSHA384.DoWork, BackgroundWorkerSHA512.DoWork, BackgroundWorkerCRC32.DoWork
+        e.Result = SetFile.ComputeHash(_selectedFile, CStr(e.Argument), CType(sender, BackgroundWorker))
+    End Sub
+
+    Private Sub HashWorker_ProgressChanged(ByVal sender As Object, ByVal e As ProgressChangedEventArgs) Handles BackgroundWorkerMD5.ProgressChanged, BackgroundWorkerSHA1.ProgressChanged, BackgroundWorkerSHA256.ProgressChanged, BackgroundWorkerSHA384.ProgressChanged, BackgroundWorkerSHA512.ProgressChanged, BackgroundWorkerCRC32.ProgressChanged
+        CType(HashRow(sender)(0), ProgressBar).Value = e.ProgressPercentage
+    End Sub
+
+    Private Sub HashWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles BackgroundWorkerMD5.RunWorkerCompleted, BackgroundWorkerSHA1.RunWorkerCompleted, BackgroundWorkerSHA256.RunWorkerCompleted, BackgroundWorkerSHA384.RunWorkerCompleted, BackgroundWorkerSHA512.RunWorkerCompleted, BackgroundWorkerCRC32.RunWorkerCompleted
+        ' A file that can't be read shows its error in the row instead of a digest.
+        HashRow(sender)(1).Text = If(e.Error Is Nothing, CStr(e.Result), e.Error.Message)
+    End Sub
+
+    Private Sub BackgroundWorkerVerify_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles BackgroundWorkerVerify.DoWork
+        ' ChecksumString holds what Button14_Click set for the row, so it is told apart by the
+        ' same numbers.
+        Dim algorithms As New Dictionary(Of String, String) From {{_resourceLookup(2400), "CRC32"}, {_resourceLookup(2418), "MD5"}, {_resourceLookup(2423), "SHA1"}, {_resourceLookup(2432), "SHA256"}, {_resourceLookup(2441), "SHA384"}, {_resourceLookup(2450), "SHA512"}}
+        e.Result = String.Compare(SetFile.ComputeHash(FileLocation, algorithms(ChecksumString), BackgroundWorkerVerify), VerifyHash, False) = 0
+    End Sub
+
+    Private Sub BackgroundWorkerVerify_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles BackgroundWorkerVerify.RunWorkerCompleted
+        Button9.Visible = True
+        Circle1.StopCircle()
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message, _resourceLookup(2361) & Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        ElseIf CBool(e.Result) Then
+            MessageBox.Show(UiResources.HashDoesMatch, _resourceLookup(2361) & Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            MessageBox.Show(UiResources.HashDoesNotMatch, _resourceLookup(2361) & Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End If
+    End Sub
+
+    Private Sub TextBox7_DragEnter(ByVal sender As Object, ByVal e As DragEventArgs) Handles TextBox7.DragEnter
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then e.Effect = DragDropEffects.Copy
+    End Sub
+
+    Private Sub TextBox7_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles TextBox7.DragDrop
+        TextBox7.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
+    End Sub
+
+    Private Sub BackgroundWorkerUpdate_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles BackgroundWorkerUpdate.DoWork
+        Dim target As String = Path.Combine(AppSettings.InstallLocation, Path.GetFileName(New Uri(AppSettings.UpdateURL).LocalPath))
+        Using WebClientObject As New WebClient
+            WebClientObject.Proxy = Nothing
+            WebClientObject.DownloadFile(AppSettings.UpdateURL, target)
+        End Using
+        e.Result = target
+    End Sub
+
+    Private Sub BackgroundWorkerUpdate_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles BackgroundWorkerUpdate.RunWorkerCompleted
+        If e.Error Is Nothing Then
+            MessageBox.Show(CStr(e.Result), _resourceLookup(2361) & Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            MessageBox.Show(UiResources.UpdateServerUnavailableString, _resourceLookup(2361) & Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End If
+    End Sub
+#End Region
+
 End Class
