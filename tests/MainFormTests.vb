@@ -150,6 +150,13 @@ Public Class MainFormTests
         Assert.Contains("missing.txt", _form.TextBox8.Text)
     End Sub
 
+    Private Function VerifyAndAnswer() As String
+        Return Answer(Sub()
+                          _form.Button14.PerformClick()
+                          WaitFor(Function() _form.Button9.Visible)
+                      End Sub)
+    End Function
+
     <Fact>
     Public Sub VerifyAFileSaysWhetherItMatches()
         _form.RadioButton2.Checked = True
@@ -157,17 +164,11 @@ Public Class MainFormTests
         _form.TextBox2.Text = "25F9E794323B453885F5181F1B624D0B"
         For Each check As String() In {New String() {"123456789", UiResources.HashDoesMatch}, New String() {"123456780", UiResources.HashDoesNotMatch}}
             _form.TextBox7.Text = NewFile("second.txt", check(0))
-            Assert.Equal(_title & "|" & check(1), Answer(Sub()
-                                                              _form.Button14.PerformClick()
-                                                              WaitFor(Function() _form.Button9.Visible)
-                                                          End Sub))
+            Assert.Equal(_title & "|" & check(1), VerifyAndAnswer())
             Assert.False(_form.Circle1.Visible)
         Next
         _form.TextBox7.Text = Path.Combine(_folder, "missing.txt")
-        Assert.Contains("missing.txt", Answer(Sub()
-                                                  _form.Button14.PerformClick()
-                                                  WaitFor(Function() _form.Button9.Visible)
-                                              End Sub))
+        Assert.Contains("missing.txt", VerifyAndAnswer())
     End Sub
 
     <Fact>
