@@ -99,8 +99,28 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Public Sub UpdateCheckWithoutTheServerSaysItIsUnavailable()
+    Public Sub UpdateCheckWithoutTheServerOrAVersionSaysItIsUnavailable()
         Assert.Equal(_title & "|" & UiResources.UpdateServerUnavailableString, Answer(AddressOf _form.ButtonUpdate.PerformClick))
+        ' A page on this machine that reports the update link and gives no version.
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim address As String = "http://127.0.0.1:" & CType(probe.LocalEndpoint, Net.IPEndPoint).Port & "/"
+        probe.Stop()
+        Using server As New Net.HttpListener()
+            server.Prefixes.Add(address)
+            server.Start()
+            server.BeginGetContext(Sub(request)
+                                       Dim response As Net.HttpListenerResponse = server.EndGetContext(request).Response
+                                       response.Close(Text.Encoding.UTF8.GetBytes("<2409>"), False)
+                                   End Sub, Nothing)
+            Dim given As Callbacks.IndexToText = MainForm._resourceLookup
+            MainForm._resourceLookup = Function(index) If(index = 2544, address & "?", If(index = 2621, "<(\d+)>", given(index)))
+            Try
+                Assert.Equal(_title & "|" & UiResources.UpdateServerUnavailableString, Answer(AddressOf _form.ButtonUpdate.PerformClick))
+            Finally
+                MainForm._resourceLookup = given
+            End Try
+        End Using
     End Sub
 
     <Fact>

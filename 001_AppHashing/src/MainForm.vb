@@ -262,9 +262,11 @@ Partial Class MainForm
 
             ' With Proxy set to Nothing, the request goes out directly and ignores the system
             ' proxy settings.
-            WebClientObject.Proxy = Nothing
-            WebClientObject.Encoding = Encoding.UTF8
-            WebContents = WebClientObject.DownloadString(String.Concat(_resourceLookup(2544), FormHelper.BuildQuery(AppSettings.UpdateURL)))
+            Using WebClientObject
+                WebClientObject.Proxy = Nothing
+                WebClientObject.Encoding = Encoding.UTF8
+                WebContents = WebClientObject.DownloadString(String.Concat(_resourceLookup(2544), FormHelper.BuildQuery(AppSettings.UpdateURL)))
+            End Using
 
             LinkMatch = Regex.Match(WebContents, _resourceLookup(2621))
             VerMatch = Regex.Match(WebContents, _resourceLookup(2658))
@@ -322,11 +324,10 @@ Partial Class MainForm
             AppSettings.ThereIsAnUpdate = False
         End Try
 
-        If AppSettings.ThereIsAnUpdate = True Then
-            ' This comparison runs after the Try block, so any UpdateVersion that reaches it must
-            ' be text System.Version accepts, such as 2.1.0.0. The Try only guards the download
-            ' and the parsing.
-            Dim NewVersion As New System.Version(AppSettings.UpdateVersion)
+        ' Only an UpdateVersion that System.Version accepts, such as 2.1.0.0, reaches the
+        ' comparison; any other text, the fallback text too, ends like a failed check.
+        Dim NewVersion As System.Version = Nothing
+        If AppSettings.ThereIsAnUpdate = True AndAlso System.Version.TryParse(AppSettings.UpdateVersion, NewVersion) Then
             Dim CurrentVersion As New System.Version(Application.ProductVersion)
             ' A remote version equal to or older than the running one gives the same
             ' NoUpdateAvailable message. Only a strictly newer version offers the download.
