@@ -67,8 +67,10 @@ Public Class MainFormTests
         _form.TextBox4.Text = "AB12"
         _form.TextBox7.Text = "AB12"
         Assert.Equal(_title & "|" & UiResources.HashDoesMatch, Answer(AddressOf _form.Button14.PerformClick))
-        _form.TextBox7.Text = "ab12"
-        Assert.Equal(_title & "|" & UiResources.HashDoesNotMatch, Answer(AddressOf _form.Button14.PerformClick))
+        For Each other As String In New String() {"ab12", ""}
+            _form.TextBox7.Text = other
+            Assert.Equal(_title & "|" & UiResources.HashDoesNotMatch, Answer(AddressOf _form.Button14.PerformClick))
+        Next
     End Sub
 
     <Fact>

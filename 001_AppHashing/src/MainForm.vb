@@ -103,12 +103,13 @@ Partial Class MainForm
         If RadioButton1.Checked = True Then
             ' This compare is case-sensitive, so a typed hash matches only when its letter case
             ' equals the shown result. Because Or is used, all six boxes are compared every time.
-            If String.Compare(TextBox8.Text, TextBox7.Text, False) = 0 Or _
+            ' An empty TextBox7 never matches, though empty boxes of rows not hashed equal it.
+            If TextBox7.Text <> "" AndAlso (String.Compare(TextBox8.Text, TextBox7.Text, False) = 0 Or _
             String.Compare(TextBox2.Text, TextBox7.Text, False) = 0 Or _
             String.Compare(TextBox3.Text, TextBox7.Text, False) = 0 Or _
             String.Compare(TextBox4.Text, TextBox7.Text, False) = 0 Or _
             String.Compare(TextBox5.Text, TextBox7.Text, False) = 0 Or _
-            String.Compare(TextBox6.Text, TextBox7.Text, False) = 0 Then
+            String.Compare(TextBox6.Text, TextBox7.Text, False) = 0) Then
                 System.Windows.Forms.MessageBox.Show(UiResources.HashDoesMatch, _resourceLookup(2361) & Application.ProductName, _
                 System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
             Else
