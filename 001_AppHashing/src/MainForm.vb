@@ -14,7 +14,7 @@ Imports g
 
 Partial Class MainForm
 #Region "Global Variables"
-    Dim SetFile As New HashEngine(AppSettings.InstallLocation)
+    Dim Hasher As New HashEngine(AppSettings.InstallLocation)
     Friend _selectedFile As String
     Dim md5countupper As String
     Dim sha1countupper As String
@@ -30,7 +30,7 @@ Partial Class MainForm
     Friend _sha512Checked As Boolean = False
     Friend _crc32Checked As Boolean = False
 
-    Dim allowxp As Boolean = True
+    Dim pasteFromClipboard As Boolean = True
 
     Private VerifyHash As String
     Private ChecksumString As String
@@ -60,9 +60,9 @@ Partial Class MainForm
         Process.Start(_resourceLookup(2468) & Uri.EscapeDataString(TextBox6.Text))
     End Sub
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles Button7.Click
-        ' With allowxp True, Button9 pastes from the clipboard. With allowxp False, Button9 opens
-        ' a file dialog instead.
-        allowxp = True
+        ' With pasteFromClipboard True, Button9 pastes from the clipboard. With it False, Button9
+        ' opens a file dialog instead.
+        pasteFromClipboard = True
         TextBox7.Text = _resourceLookup(387)
         TextBox7.ReadOnly = False
         TextBox7.AllowDrop = False
@@ -71,7 +71,7 @@ Partial Class MainForm
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' In file mode TextBox7 is read-only, so its text comes only from the dialog or a drop.
-        allowxp = False
+        pasteFromClipboard = False
         TextBox7.Text = _resourceLookup(387)
         TextBox7.ReadOnly = True
         TextBox7.AllowDrop = True
@@ -86,7 +86,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        If allowxp = True Then
+        If pasteFromClipboard = True Then
             ' Clipboard.GetText returns an empty string when the clipboard holds no text.
             TextBox7.Text = Clipboard.GetText()
         Else
@@ -251,7 +251,7 @@ Partial Class MainForm
 #End Region
 
 #Region "Update Checker"
-    Private Sub Button10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUpdate.Click
+    Private Sub ButtonUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUpdate.Click
         Try
             Dim WebClientObject As New WebClient
             Dim WebContents As String
@@ -336,7 +336,6 @@ Partial Class MainForm
                 System.Windows.Forms.MessageBox.Show(UiResources.NoUpdateAvailable, _resourceLookup(2361) & Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
             ElseIf NewVersion > CurrentVersion Then
                 Dim resultupdate As DialogResult
-                resultupdate = New DialogResult
 
                 resultupdate = System.Windows.Forms.MessageBox.Show(UiResources.NewUpdateAvailable, _resourceLookup(2361) & Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
@@ -393,7 +392,7 @@ Partial Class MainForm
     End Function
 
     Private Sub HashWorker_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles BackgroundWorkerMD5.DoWork, BackgroundWorkerSHA1.DoWork, BackgroundWorkerSHA256.DoWork, BackgroundWorkerSHA384.DoWork, BackgroundWorkerSHA512.DoWork, BackgroundWorkerCRC32.DoWork
-        e.Result = SetFile.ComputeHash(_selectedFile, CStr(e.Argument), CType(sender, BackgroundWorker))
+        e.Result = Hasher.ComputeHash(_selectedFile, CStr(e.Argument), CType(sender, BackgroundWorker))
     End Sub
 
     Private Sub HashWorker_ProgressChanged(ByVal sender As Object, ByVal e As ProgressChangedEventArgs) Handles BackgroundWorkerMD5.ProgressChanged, BackgroundWorkerSHA1.ProgressChanged, BackgroundWorkerSHA256.ProgressChanged, BackgroundWorkerSHA384.ProgressChanged, BackgroundWorkerSHA512.ProgressChanged, BackgroundWorkerCRC32.ProgressChanged
@@ -409,7 +408,7 @@ Partial Class MainForm
         ' ChecksumString holds what Button14_Click set for the row, so it is told apart by the
         ' same numbers.
         Dim algorithms As New Dictionary(Of String, String) From {{_resourceLookup(2400), "CRC32"}, {_resourceLookup(2418), "MD5"}, {_resourceLookup(2423), "SHA1"}, {_resourceLookup(2432), "SHA256"}, {_resourceLookup(2441), "SHA384"}, {_resourceLookup(2450), "SHA512"}}
-        e.Result = String.Compare(SetFile.ComputeHash(FileLocation, algorithms(ChecksumString), BackgroundWorkerVerify), VerifyHash, False) = 0
+        e.Result = String.Compare(Hasher.ComputeHash(FileLocation, algorithms(ChecksumString), BackgroundWorkerVerify), VerifyHash, False) = 0
     End Sub
 
     Private Sub BackgroundWorkerVerify_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles BackgroundWorkerVerify.RunWorkerCompleted
