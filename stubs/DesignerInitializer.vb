@@ -4,7 +4,7 @@
 Imports System.Reflection
 Imports Callbacks
 
-Namespace Global.e
+Namespace Global.Initialization
     Public NotInheritable Class DesignerInitializer
         Public Shared Sub Initialize(ByVal type As Type)
             For Each field As FieldInfo In type.GetFields(BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic)

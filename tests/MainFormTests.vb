@@ -1,6 +1,5 @@
 Imports System.IO
 Imports App.Hashing
-Imports g
 
 Public Class MainFormTests
     Implements IDisposable

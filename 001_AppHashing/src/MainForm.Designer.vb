@@ -245,8 +245,8 @@ Partial Class MainForm
         Me.TextBox7.Size = New Size(300, 20)
         Me.Button9.Location = New Point(312, 48)
         Me.Button9.Size = New Size(30, 23)
-        Me.Button9.Image = Global.g.UiResources.PasteHS
-        Me.ToolTip1.SetToolTip(Me.Button9, Global.g.UiResources.PasteClipboard)
+        Me.Button9.Image = Global.App.Hashing.UiResources.PasteHS
+        Me.ToolTip1.SetToolTip(Me.Button9, Global.App.Hashing.UiResources.PasteClipboard)
         Me.Button14.Location = New Point(348, 48)
         Me.Button14.Size = New Size(60, 23)
         Me.Button14.Text = "Verify"

@@ -9,8 +9,7 @@ Imports System.ComponentModel
 Imports Circle
 Imports Callbacks
 Imports Utilities
-Imports e
-Imports g
+Imports Initialization
 
 Partial Class MainForm
 #Region "Global Variables"
