@@ -5,7 +5,7 @@ Public Class Circle
     Dim sz As New Size(16, 16)
 
     Private Sub Circle_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
-        PictureBox1.BackgroundImage = App.Resources2.staticcircle
+        PictureBox1.BackgroundImage = App.Resources.staticcircle
     End Sub
 
     Protected Overrides Sub OnResize(ByVal e As System.EventArgs)
@@ -35,7 +35,7 @@ Public Class Circle
         frame = -1
 
         PictureBox1.Image = Nothing
-        PictureBox1.BackgroundImage = App.Resources2.staticcircle
+        PictureBox1.BackgroundImage = App.Resources.staticcircle
         Visible = False
     End Sub
 End Class
